@@ -1,0 +1,2 @@
+CREATE TABLE Address (Idname TEXT, Name TEXT, Address TEXT, ContactNo TEXT, Age TEXT, DOB TEXT, Mobile TEXT, Phno TEXT, Email TEXT, Webpage TEXT, Notes TEXT, Compname TEXT, CompAddress TEXT, CompPhno1 TEXT, CompPhno2 TEXT, CompContactName TEXT, CompWebsite TEXT, CompEmail TEXT, BusName TEXT, BusAddress TEXT, BusPhno1 TEXT, BusPhno2 TEXT, BusContactName TEXT, BusEmail TEXT, BusWebsite TEXT, Groupname TEXT);
+CREATE TABLE GroupDetails (Groupname TEXT, GroupAddress TEXT, GroupWebsite TEXT, GroupContactNo TEXT, GroupEmail TEXT);
