@@ -208,6 +208,10 @@ Partial Public Class Main
         Me.cmdSearch.TabIndex = 6
         Me.cmdSearch.Text = "Search"
         '
+        'ContextMenu2
+        '
+        Me.ContextMenu2.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.MenuItem9})
+        '
         'MenuItem9
         '
         Me.MenuItem9.Index = 0
@@ -295,6 +299,7 @@ Partial Public Class Main
         '
         'Timer1
         '
+        Me.Timer1.Enabled = True
         Me.Timer1.Interval = 60
         Me.Timer1.SynchronizingObject = Me
         '

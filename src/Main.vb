@@ -206,6 +206,10 @@ Public Class Main
         MenuItem13_Click(sender, e)
     End Sub
 
+    Private Sub MenuItem14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem14.Click
+        MenuItem16_Click(sender, e)
+    End Sub
+
     Private Sub lstData_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles lstData.DoubleClick
         Dim g1 As String
 
