@@ -76,6 +76,17 @@ Public MustInherit Class ProgramTest
         Main.TreeView1.SelectedNode = node
     End Sub
 
+    ''' <summary>Double-clicks a group in the tree, which lists its contacts.</summary>
+    Protected Sub ListGroup(ByVal name As String)
+        SelectNode(name)
+        Raise(Main.TreeView1, "OnDoubleClick", EventArgs.Empty)
+    End Sub
+
+    ''' <summary>Raises a control's event through its protected On… method, as a user's act would.</summary>
+    Protected Shared Sub Raise(ByVal target As Control, ByVal onEvent As String, ByVal e As EventArgs)
+        GetType(Control).GetMethod(onEvent, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, New Object() {e})
+    End Sub
+
     ''' <summary>Queues actions for the modal forms that open next, one form each, in turn.</summary>
     Protected Sub Answer(ByVal ParamArray actions() As Action(Of Form))
         For Each act In actions
@@ -89,7 +100,8 @@ Public MustInherit Class ProgramTest
     End Function
 
     ' The action runs later from the modal form's own loop, so a message box that it opens is
-    ' answered by the next tick; a form that no action awaits is closed.
+    ' answered by the next tick; a form that no action awaits is closed. Mono's message box keeps
+    ' its text in msgbox_text; a dialog is known by its title.
     Private Sub AnswerTopForm(ByVal sender As Object, ByVal e As EventArgs)
         Dim top = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Modal)
         If top Is Nothing OrElse top Is Handled Then Return
