@@ -48,7 +48,7 @@ Public Class GroupDetails
                 Cmd.ExecuteNonQuery()
                 Group = ""
             End If
-            Me.Dispose()
+            Me.Close()
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
@@ -56,7 +56,7 @@ Public Class GroupDetails
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        Me.Dispose()
+        Me.Close()
     End Sub
 
 End Class

@@ -18,6 +18,7 @@ Public Class GroupTests
         Main.MenuItem6.PerformClick()
         Main.MenuItem7.PerformClick()
         Assert.Equal({"GroupDetails", "GroupDetails", "GroupDetails"}, Shown)
+        Assert.True(Main.Enabled)
         Assert.Equal({"Club||club.test||", "Team||team.test||", "Band||band.test||"}, Rows("select * from GroupDetails where Groupname not in ('Friends', 'Work')"))
         Assert.Equal("General(ann,bob,cat,dan) Friends(ann,cat) Work(bob) Club() Team() Band()", Tree())
     End Sub
@@ -28,6 +29,7 @@ Public Class GroupTests
         Answer(Fill(" "), Click("OK"), Sub(f) CType(f, GroupDetails).Button2.PerformClick())
         Main.MenuItem3.PerformClick()
         Assert.Equal({"GroupDetails", "Please Enter the Group Name.", "GroupDetails"}, Shown)
+        Assert.True(Main.Enabled)
         Assert.Equal(2, Rows("select * from GroupDetails").Length)
     End Sub
 
