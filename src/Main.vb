@@ -69,7 +69,8 @@ Public Class Main
         On Error Resume Next
         ' Element 0 of FullPath is the top-level group name, even when a contact node is selected.
         ' If nothing is selected, On Error Resume Next skips this assignment and the dialog still
-        ' opens.
+        ' opens, with no group.
+        Group = ""
         Group = Split(TreeView1.SelectedNode.FullPath, "\").GetValue(0)
         newform.ShowDialog()
         Form1_Load(sender, e)
@@ -157,6 +158,10 @@ Public Class Main
         Dim cmd As New OleDb.OleDbCommand(g4, con)
         cmd.Parameters.AddWithValue("?", Trim(g1))
         cmd.ExecuteNonQuery()
+        If Err.Number <> 0 Then
+            MsgBox(Err.Description)
+            Exit Sub
+        End If
 
         MsgBox("Contact Deleted Successfully")
         Form1_Load(sender, e)
@@ -189,6 +194,10 @@ Public Class Main
         Dim cmd As New OleDb.OleDbCommand(g4, con)
         cmd.Parameters.AddWithValue("?", Trim(g1))
         cmd.ExecuteNonQuery()
+        If Err.Number <> 0 Then
+            MsgBox(Err.Description)
+            Exit Sub
+        End If
 
         MsgBox("Group Deleted Successfully")
         Form1_Load(sender, e)
@@ -236,7 +245,7 @@ Public Class Main
             frm.txtAddress.Text = reader(2).ToString
             frm.txtContact.Text = reader(3).ToString
             frm.txtAge.Text = reader(4).ToString
-            frm.txtDob.Text = reader(5)
+            frm.txtDob.Text = reader(5).ToString
             frm.txtMobile.Text = reader(6).ToString
             frm.txtPhno.Text = reader(7).ToString
             frm.txtEmailID.Text = reader(8).ToString
@@ -261,6 +270,7 @@ Public Class Main
             ' reader while the dialog runs.
             reader.Close()
             frm.ShowDialog()
+            Form1_Load(sender, e)
         Catch Ex As Exception
             reader.Close()
 
@@ -282,7 +292,7 @@ Public Class Main
     ''' Timer1.SynchronizingObject is the form, so this runs on the UI thread and may touch Sbar.
     ''' </summary>
     Private Sub Timer1_Elapsed(ByVal sender As System.Object, ByVal e As System.Timers.ElapsedEventArgs) Handles Timer1.Elapsed
-        Sbar.Panels(1).Text = DateTime.UtcNow
+        Sbar.Panels(1).Text = DateTime.Now
     End Sub
 
     Private Sub Main_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyUp
@@ -303,6 +313,7 @@ Public Class Main
         Dim dtcom As OleDb.OleDbCommand
         Dim dtread As OleDb.OleDbDataReader
         On Error Resume Next
+        Group = ""
         Group = Split(TreeView1.SelectedNode.FullPath, "\").GetValue(0)
         If Group = "General" Then
             MsgBox("Can't Modify General Group", MsgBoxStyle.Exclamation)

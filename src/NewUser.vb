@@ -16,7 +16,7 @@ Public Class NewUser
     End Sub
 
     Dim dSet As New DataSet
-    Dim aDp As New OleDb.OleDbDataAdapter("select * from Address", con)
+    Dim aDp As New OleDb.OleDbDataAdapter("select * from Address where idname=?", con)
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Me.Dispose()
@@ -27,9 +27,10 @@ Public Class NewUser
         Select Case Mode
             Case "Insert"
                 Exit Sub
-            Case "nUpdate"
-                ' Only the first row the query returns is shown, so an empty table throws at
-                ' Rows(0) and no other contact is loaded.
+            Case "Update"
+                ' The caller sets txtIdentity before showing the dialog; that contact's row is
+                ' loaded.
+                aDp.SelectCommand.Parameters.AddWithValue("?", Trim(txtIdentity.Text))
                 aDp.Fill(dSet, "Address")
                 ' Columns are read by position, so this order must match the Address table's
                 ' column order and the insert's value list.
@@ -100,10 +101,10 @@ Public Class NewUser
 
         Catch ex As Exception
             MsgBox(ex.ToString)
+            ' The dialog stays open with the entered values, so the save can be tried again.
+            Exit Sub
         End Try
 
-        ' Also reached after an error message, so the dialog closes whether or not the save
-        ' succeeded.
         Me.Close()
 
     End Sub

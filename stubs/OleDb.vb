@@ -58,17 +58,21 @@ Namespace Global.System.Data.OleDb
 
     Public Class OleDbDataReader
         Private ReadOnly Inner As SqliteDataReader
+        Private HasRow As Boolean
 
         Friend Sub New(ByVal reader As SqliteDataReader)
             Inner = reader
         End Sub
 
         Public Function Read() As Boolean
-            Return Inner.Read()
+            HasRow = Inner.Read()
+            Return HasRow
         End Function
 
+        ' As in OLE DB, a field can be read only while Read has found a row.
         Default Public ReadOnly Property Item(ByVal ordinal As Integer) As Object
             Get
+                If Not HasRow Then Throw New InvalidOperationException("The reader has no current row.")
                 Return Inner(ordinal)
             End Get
         End Property

@@ -51,6 +51,19 @@ Public Class ContactTests
         Raise(Main.lstData, "OnDoubleClick", EventArgs.Empty)
         Assert.Equal("ann|False|Ann Lee|5551001|1990-01-01|ann@mail.test", filled)
         Assert.Equal({"ann|Ann Gray|5551001|ann@mail.test|Gray Ltd|Friends"}, Rows("select Idname, Name, ContactNo, Email, BusName, Groupname from Address where Idname = 'ann'"))
+        ' A contact that is not the table's first row and has no date of birth opens filled too.
+        Exec("insert into Address (Idname, Name, ContactNo, Groupname) values (?,?,?,?)", "eve", "Eve Park", "5555005", "Friends")
+        ListGroup("Friends")
+        Answer(Sub(f)
+                   Dim dialog = CType(f, NewUser)
+                   filled = String.Join("|", dialog.txtIdentity.Text, dialog.txtName.Text, dialog.txtContact.Text, dialog.txtDob.Text)
+                   dialog.txtContact.Text = "5555006"
+                   dialog.Button1.PerformClick()
+               End Sub)
+        Main.lstData.SelectedIndex = 2
+        Raise(Main.lstData, "OnDoubleClick", EventArgs.Empty)
+        Assert.Equal("eve|Eve Park|5555005|", filled)
+        Assert.Equal({"ann|Ann Gray|5551001", "eve|Eve Park|5555006"}, Rows("select Idname, Name, ContactNo from Address where Idname in ('ann', 'eve')"))
     End Sub
 
     <Fact>

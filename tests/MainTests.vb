@@ -44,7 +44,7 @@ Public Class MainTests
             Application.DoEvents()
             Threading.Thread.Sleep(10)
         Loop
-        Assert.InRange(Date.Parse(Main.Sbar.Panels(1).Text), Date.UtcNow.AddMinutes(-1), Date.UtcNow)
+        Assert.InRange(Date.Parse(Main.Sbar.Panels(1).Text), Date.Now.AddMinutes(-1), Date.Now)
         Raise(Main.lstData, "OnMouseMove", New MouseEventArgs(MouseButtons.None, 0, 5, 5, 0))
         Assert.Equal("Dbl Click any Contact to see details", Main.Sbar.Panels(0).Text)
         Raise(Main.TreeView1, "OnMouseMove", New MouseEventArgs(MouseButtons.None, 0, 5, 5, 0))
