@@ -85,7 +85,7 @@ Public Class Main
 
         ' TreeNode.ToString gives "TreeNode: <text>". Taking everything after the first ":" and
         ' trimming it leaves the group name, e.g. "TreeNode: Friends" becomes "Friends".
-        g = Mid(TreeView1.SelectedNode.ToString, InStr(TreeView1.SelectedNode.ToString, Mid(":", 1), CompareMethod.Text) + 1)
+        g = Mid(TreeView1.SelectedNode.ToString, InStr(TreeView1.SelectedNode.ToString, ":", CompareMethod.Text) + 1)
         da = New OleDb.OleDbDataAdapter("select * from Address where groupname=?", con)
         da.SelectCommand.Parameters.AddWithValue("?", Trim(g))
 
