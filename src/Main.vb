@@ -20,7 +20,7 @@ Public Class Main
     Dim i As Short
     Dim j As Short
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Main_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Reloads both panes from the database. It runs at startup and again after every add, edit
         ' or delete, so it must clear the tree and list before refilling them.
         Dim da As New OleDb.OleDbDataAdapter("select * from Address", con)
@@ -73,7 +73,7 @@ Public Class Main
         Group = ""
         Group = Split(TreeView1.SelectedNode.FullPath, "\").GetValue(0)
         newform.ShowDialog()
-        Form1_Load(sender, e)
+        Main_Load(sender, e)
     End Sub
 
     Private Sub TreeView1_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles TreeView1.DoubleClick
@@ -123,7 +123,7 @@ Public Class Main
         Dim grp As New GroupDetails()
         Mode = "Insert"
         grp.ShowDialog()
-        Form1_Load(sender, e)
+        Main_Load(sender, e)
     End Sub
 
 
@@ -164,7 +164,7 @@ Public Class Main
         End If
 
         MsgBox("Contact Deleted Successfully")
-        Form1_Load(sender, e)
+        Main_Load(sender, e)
 
     End Sub
 
@@ -200,7 +200,7 @@ Public Class Main
         End If
 
         MsgBox("Group Deleted Successfully")
-        Form1_Load(sender, e)
+        Main_Load(sender, e)
     End Sub
 
     Private Sub MenuItem9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem9.Click
@@ -270,7 +270,7 @@ Public Class Main
             ' reader while the dialog runs.
             reader.Close()
             frm.ShowDialog()
-            Form1_Load(sender, e)
+            Main_Load(sender, e)
         Catch Ex As Exception
             reader.Close()
 
@@ -340,7 +340,7 @@ Public Class Main
         ' The reader is closed before the dialog opens, as in lstData_DoubleClick.
         dtread.Close()
         frm.ShowDialog()
-        Form1_Load(sender, e)
+        Main_Load(sender, e)
     End Sub
 
     Private Sub lstData_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lstData.SelectedIndexChanged
