@@ -79,15 +79,15 @@ Public Class Main
     Private Sub TreeView1_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles TreeView1.DoubleClick
         Dim da As New OleDb.OleDbDataAdapter("select * from Address", con)
         Dim ds As New DataSet
-        Dim g As String
+        Dim groupname As String
         ds.Clear()
         da.Fill(ds, "Address")
 
         ' TreeNode.ToString gives "TreeNode: <text>". Taking everything after the first ":" and
         ' trimming it leaves the group name, e.g. "TreeNode: Friends" becomes "Friends".
-        g = Mid(TreeView1.SelectedNode.ToString, InStr(TreeView1.SelectedNode.ToString, ":", CompareMethod.Text) + 1)
+        groupname = Mid(TreeView1.SelectedNode.ToString, InStr(TreeView1.SelectedNode.ToString, ":", CompareMethod.Text) + 1)
         da = New OleDb.OleDbDataAdapter("select * from Address where groupname=?", con)
-        da.SelectCommand.Parameters.AddWithValue("?", Trim(g))
+        da.SelectCommand.Parameters.AddWithValue("?", Trim(groupname))
 
         Dim ds1 As New DataSet
         da.Fill(ds1)
@@ -102,7 +102,7 @@ Public Class Main
         Next
 
         ' "General" replaces the group result with every contact.
-        If Trim(g) = "General" Then
+        If Trim(groupname) = "General" Then
             lstData.Items.Clear()
             For i = 0 To ds.Tables(0).Rows.Count - 1
                 lstData.Items.Add(ds.Tables(0).Rows(i).Item(0) & " : Phno " & ds.Tables(0).Rows(i).Item(3))
@@ -140,23 +140,21 @@ Public Class Main
     End Sub
 
     Private Sub MenuItem12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem12.Click
-        Dim g1, g4, g5 As String
+        Dim idname As String
         On Error Resume Next
         ' The id is the text before the first ":" in the list item. With no selection this is
         ' empty and the prompt below is shown.
-        g1 = Trim(Split(lstData.SelectedItem, ":").GetValue(0))
-        If Trim(g1) = "" Then
+        idname = Trim(Split(lstData.SelectedItem, ":").GetValue(0))
+        If Trim(idname) = "" Then
             MsgBox("Please Select the Contact")
             Exit Sub
         End If
 
-        g5 = MsgBox("Do you want to really delete the contact of " & g1, MsgBoxStyle.Information + MsgBoxStyle.YesNo)
-        If g5 = MsgBoxResult.No Then
+        If MsgBox("Do you want to really delete the contact of " & idname, MsgBoxStyle.Information + MsgBoxStyle.YesNo) = MsgBoxResult.No Then
             Exit Sub
         End If
-        g4 = "delete from Address where Idname=?"
-        Dim cmd As New OleDb.OleDbCommand(g4, con)
-        cmd.Parameters.AddWithValue("?", Trim(g1))
+        Dim cmd As New OleDb.OleDbCommand("delete from Address where Idname=?", con)
+        cmd.Parameters.AddWithValue("?", Trim(idname))
         cmd.ExecuteNonQuery()
         If Err.Number <> 0 Then
             MsgBox(Err.Description)
@@ -170,29 +168,26 @@ Public Class Main
 
 
     Private Sub MenuItem13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem13.Click
-        Dim g1, g4, g5 As String
+        Dim groupname As String
         On Error Resume Next
         ' Only the top-level name is used, so selecting a contact targets its group.
-        g1 = Split(TreeView1.SelectedNode.FullPath, "\").GetValue(0)
-        If g1 = "General" Then
+        groupname = Split(TreeView1.SelectedNode.FullPath, "\").GetValue(0)
+        If groupname = "General" Then
             MsgBox("Can't Delete General", MsgBoxStyle.Exclamation)
             Exit Sub
         End If
-        If Trim(g1) = "" Then
+        If Trim(groupname) = "" Then
             MsgBox("Please select the Group Name")
             Exit Sub
         End If
-        g5 = MsgBox("Do you want to really delete the Group of " & g1, MsgBoxStyle.Information + MsgBoxStyle.YesNo)
-        If g5 = MsgBoxResult.No Then
+        If MsgBox("Do you want to really delete the Group of " & groupname, MsgBoxStyle.Information + MsgBoxStyle.YesNo) = MsgBoxResult.No Then
             Exit Sub
         End If
 
         ' Only GroupDetails rows are removed. Address rows keep their groupname and still appear
         ' under "General".
-        g4 = "delete from Groupdetails where groupname=?"
-
-        Dim cmd As New OleDb.OleDbCommand(g4, con)
-        cmd.Parameters.AddWithValue("?", Trim(g1))
+        Dim cmd As New OleDb.OleDbCommand("delete from Groupdetails where groupname=?", con)
+        cmd.Parameters.AddWithValue("?", Trim(groupname))
         cmd.ExecuteNonQuery()
         If Err.Number <> 0 Then
             MsgBox(Err.Description)
@@ -220,13 +215,13 @@ Public Class Main
     End Sub
 
     Private Sub lstData_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles lstData.DoubleClick
-        Dim g1 As String
+        Dim idname As String
 
 
-        g1 = Split(lstData.SelectedItem, ":").GetValue(0)
+        idname = Split(lstData.SelectedItem, ":").GetValue(0)
         ' The id comes from the list item text, as in the delete handler.
         Dim cmd As New OleDb.OleDbCommand("select * from address where idname=?", con)
-        cmd.Parameters.AddWithValue("?", Trim(g1))
+        cmd.Parameters.AddWithValue("?", Trim(idname))
         Dim reader As OleDb.OleDbDataReader
         Try
             reader = cmd.ExecuteReader
