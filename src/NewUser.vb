@@ -90,13 +90,13 @@ Public Class NewUser
                 End If
                 ' The statement lists no columns, so the 26 values must follow the table's column
                 ' order exactly.
-                Dim CmD As New OleDb.OleDbCommand("insert into Address Values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)", con)
+                Dim Cmd As New OleDb.OleDbCommand("insert into Address Values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)", con)
                 ' The identity leads, the form fields follow in load order, and Group fills the
                 ' last column.
                 For Each Value As String In New String() {Trim(txtIdentity.Text), Trim(txtName.Text), Trim(txtAddress.Text), Trim(txtContact.Text), Trim(txtAge.Text), Trim(txtDob.Text), Trim(txtMobile.Text), Trim(txtPhno.Text), Trim(txtEmailID.Text), Trim(txtWebsite.Text), Trim(txtNotes.Text), Trim(txtCompName.Text), Trim(txtCompAddress.Text), Trim(txtCompPhno1.Text), Trim(txtCompPhno2.Text), Trim(txtCompContactname.Text), Trim(txtCompWebSite.Text), Trim(txtcompEmail.Text), Trim(txtBusName.Text), Trim(txtBusAddress.Text), Trim(txtBusPhno1.Text), Trim(txtBusPhno2.Text), Trim(txtBusContactName.Text), Trim(txtBusEmail.Text), Trim(txtBusWebsite.Text), Trim(Group)}
-                    CmD.Parameters.AddWithValue("?", Value)
+                    Cmd.Parameters.AddWithValue("?", Value)
                 Next
-                CmD.ExecuteNonQuery()
+                Cmd.ExecuteNonQuery()
             End If
 
         Catch ex As Exception
